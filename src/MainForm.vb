@@ -47,7 +47,7 @@ Public Class MainForm
         vMod.goText = SourceTextBox.Text
         SourceTextBox.SelectAll()
         ' Leaves the caret at the start with nothing selected.
-        SourceTextBox.SelectionLength = 0
+        SourceTextBox.Select(0, 0)
         Me.TopMost = True
     End Sub
 

@@ -28,7 +28,7 @@ Public Class MainForm
         ' each one ends with CrLf, including the last.
         For e1 = 0 To SourceTextBox.Lines.Length - 1
             If SourceTextBox.Lines(e1).ToString.Trim <> "" Then
-                sb.AppendLine(SourceTextBox.Lines(e1).ToString)
+                sb.Append(SourceTextBox.Lines(e1).ToString & vbCrLf)
             End If
         Next
 
@@ -77,12 +77,12 @@ Public Class MainForm
         btnNline.PerformClick()
         btnUnview.PerformClick()
 
-        ' Each CrLf pair becomes the close tag, a CrLf, then the open tag.
-        ResultTextBox.Text = Replace(vMod.goText, vbCrLf & vbCrLf, tmpTagEnd & vbCrLf & tmpTagHead)
+        If vMod.goText = "" Then Exit Sub
+        ' Each CrLf becomes the close tag, a CrLf, then the open tag.
+        ResultTextBox.Text = Replace(vMod.goText, vbCrLf, tmpTagEnd & vbCrLf & tmpTagHead)
         vMod.goText = ResultTextBox.Text
 
-        ' Drops the last fs characters. If every source line is blank, goText is empty here, so
-        ' Mid gets a negative length and throws.
+        ' Drops the last fs characters, the open tag after the last CrLf.
         vMod.goText = tmpTagHead & Mid(vMod.goText, 1, Len(vMod.goText) - fs)
         ResultTextBox.Text = vMod.goText
     End Sub
@@ -113,7 +113,7 @@ Public Class MainForm
     End Sub
 
     Private Sub tsbSpace_Click(sender As Object, e As EventArgs) Handles tsbSpace.Click
-        Windows.Forms.SendKeys.Send("{SPACE}")
+        Windows.Forms.SendKeys.Send(" ")
     End Sub
 
     Private Sub tsbEnter_Click(sender As Object, e As EventArgs) Handles tsbEnter.Click

@@ -39,8 +39,23 @@ Public Class MainFormTests
     End Sub
 
     <Fact>
+    Public Sub ProcessAllKeepsTheNonBlankLinesWithoutTabsEachEndingInCrLf()
+        Assert.Equal("第一行A" & vbCrLf & "second" & vbCrLf, Result("第一行" & vbTab & "A" & vbCrLf & "  " & vbCrLf & "second", Form.btnJG))
+    End Sub
+
+    <Fact>
+    Public Sub RemoveLineBreaksJoinsTheLines()
+        Assert.Equal("abc", Result("a" & vbCrLf & "b" & vbCrLf & "c", Form.btncspace))
+    End Sub
+
+    <Fact>
     Public Sub RemoveBlankLinesKeepsTheOtherLinesUntrimmedEachEndingInCrLf()
         Assert.Equal(" a" & vbCrLf & "b" & vbCrLf, Result(" a" & vbCrLf & vbTab & vbCrLf & vbCrLf & "b", Form.btnNline))
+    End Sub
+
+    <Fact>
+    Public Sub RemoveTabsKeepsTheLineBreaks()
+        Assert.Equal("ab" & vbCrLf & "c", Result("a" & vbTab & "b" & vbCrLf & vbTab & "c", Form.btnUnview))
     End Sub
 
     <Fact>
@@ -53,6 +68,36 @@ Public Class MainFormTests
     <Fact>
     Public Sub TagEachLineLeavesTheResultEmptyWhenEveryLineIsBlank()
         Assert.Equal("", Result("  " & vbCrLf & vbTab, Form.btnAddP))
+    End Sub
+
+    <Fact>
+    Public Sub CopyResultPutsTheWholeResultOnTheClipboard()
+        Form.ResultTextBox.Text = "x" & vbCrLf & "y"
+        Form.btnCopyA.PerformClick()
+        Assert.Equal("x" & vbCrLf & "y", Clipboard.GetText())
+    End Sub
+
+    <Fact>
+    Public Sub ToolbarEditsTheSource()
+        Dim box = Form.SourceTextBox
+        box.Text = "abc" & vbCrLf & "d"
+        box.Select(0, 1)
+        Form.tsbCopy.PerformClick()
+        Assert.Equal("a", Clipboard.GetText())
+        box.Select(1, 1)
+        Form.CutButton.PerformClick()
+        Assert.Equal("b", Clipboard.GetText())
+        Assert.Equal("ac" & vbCrLf & "d", box.Text)
+        box.Select(2, 0)
+        Form.tsbPaste.PerformClick()
+        Assert.Equal("acb" & vbCrLf & "d", box.Text)
+        Form.tsbSAll.PerformClick()
+        Assert.Equal(box.Text, box.SelectedText)
+        Form.tsbCopyall.PerformClick()
+        Assert.Equal(box.Text, Clipboard.GetText())
+        Assert.Equal(0, box.SelectionLength)
+        Form.tsbNew.PerformClick()
+        Assert.Equal("", box.Text)
     End Sub
 
     <Fact>
@@ -71,5 +116,31 @@ Public Class MainFormTests
         Assert.Equal(2, box.SelectionStart)
         Press(Form.tsbEnter)
         Assert.Equal("ab" & Environment.NewLine, box.Text)
+    End Sub
+
+    <Fact>
+    Public Sub KeepOnTopTogglesItsCheckAndTheWindowsTopMost()
+        Form.tsbTop.PerformClick()
+        Assert.False(Form.tsbTop.Checked)
+        Assert.False(Form.TopMost)
+        Form.tsbTop.PerformClick()
+        Assert.True(Form.tsbTop.Checked)
+        Assert.True(Form.TopMost)
+    End Sub
+
+    <Fact>
+    Public Sub EveryProcessingButtonLeavesTheResultAloneWhileTheSourceIsEmpty()
+        For Each button In {Form.btnJG, Form.btncspace, Form.btnNline, Form.btnUnview, Form.btnAddP}
+            Form.ResultTextBox.Text = "kept"
+            Assert.Equal("kept", Result("", button))
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub AStepWorksOnThePreviousStepsOutputAndEditingTheSourceStartsOver()
+        Assert.Equal("a" & vbTab & "bc", Result("a" & vbTab & "b" & vbCrLf & "c", Form.btncspace))
+        Form.btnUnview.PerformClick()
+        Assert.Equal("abc", Form.ResultTextBox.Text)
+        Assert.Equal("de" & vbCrLf & "f", Result("d" & vbTab & "e" & vbCrLf & "f", Form.btnUnview))
     End Sub
 End Class

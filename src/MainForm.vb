@@ -43,7 +43,7 @@ Public Class MainForm
     End Sub
 
 
-    Private Sub frmM_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub MainForm_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         vMod.goText = SourceTextBox.Text
         SourceTextBox.SelectAll()
         ' Leaves the caret at the start with nothing selected.
@@ -52,7 +52,7 @@ Public Class MainForm
     End Sub
 
 
-    Private Sub TextBox1_TextChanged(sender As Object, e As EventArgs) Handles SourceTextBox.TextChanged
+    Private Sub SourceTextBox_TextChanged(sender As Object, e As EventArgs) Handles SourceTextBox.TextChanged
         ' The steps read vMod.goText and write only ResultTextBox, so this handler doesn't fire in
         ' the middle of a chain, and each chain starts from the current source text.
         vMod.goText = SourceTextBox.Text
@@ -103,7 +103,7 @@ Public Class MainForm
         SourceTextBox.SelectAll()
     End Sub
 
-    Private Sub tsbCut_Click(sender As Object, e As EventArgs) Handles CutButton.Click
+    Private Sub CutButton_Click(sender As Object, e As EventArgs) Handles CutButton.Click
         SourceTextBox.Cut()
     End Sub
 

@@ -22,13 +22,13 @@ Public Class MainForm
     Private Sub btnNline_Click(sender As Object, e As EventArgs) Handles btnNline.Click
         If SourceTextBox.Text = "" Then Exit Sub
         Dim sb As New StringBuilder
-        Dim e1 As Integer
+        Dim i As Integer
         ' Rebuilds from the source box's lines, not from vMod.goText, so the output of an earlier
         ' step is replaced. Whitespace-only lines are dropped. Kept lines are not trimmed, and
         ' each one ends with CrLf, including the last.
-        For e1 = 0 To SourceTextBox.Lines.Length - 1
-            If SourceTextBox.Lines(e1).ToString.Trim <> "" Then
-                sb.Append(SourceTextBox.Lines(e1).ToString & vbCrLf)
+        For i = 0 To SourceTextBox.Lines.Length - 1
+            If SourceTextBox.Lines(i).Trim <> "" Then
+                sb.Append(SourceTextBox.Lines(i) & vbCrLf)
             End If
         Next
 
@@ -62,16 +62,15 @@ Public Class MainForm
         If SourceTextBox.Text = "" Then Exit Sub
         Dim tmpTagHead As String
         Dim tmpTagEnd As String
-        Dim fs As Integer
-        Dim pCblng As String
+        Dim tagHeadLength As Integer
+        Dim tagName As String
 
-        pCblng = cbbTag.Text
-        tmpTagHead = "<" & pCblng & ">"
-        tmpTagEnd = "</" & pCblng & ">"
-        ' fs is the length of the opening tag, which is the name plus "<" and ">". For example,
-        ' tag "1" gives "<1>" and fs 3.
-        fs = Len(pCblng)
-        fs = fs + 2
+        tagName = cbbTag.Text
+        tmpTagHead = "<" & tagName & ">"
+        tmpTagEnd = "</" & tagName & ">"
+        ' The opening tag is the name plus "<" and ">": tag "1" gives "<1>", of length 3.
+        tagHeadLength = Len(tagName)
+        tagHeadLength = tagHeadLength + 2
 
         btncspace.PerformClick()
         btnNline.PerformClick()
@@ -82,8 +81,8 @@ Public Class MainForm
         ResultTextBox.Text = Replace(vMod.goText, vbCrLf, tmpTagEnd & vbCrLf & tmpTagHead)
         vMod.goText = ResultTextBox.Text
 
-        ' Drops the last fs characters, the open tag after the last CrLf.
-        vMod.goText = tmpTagHead & Mid(vMod.goText, 1, Len(vMod.goText) - fs)
+        ' Drops the last tagHeadLength characters, the open tag after the last CrLf.
+        vMod.goText = tmpTagHead & Mid(vMod.goText, 1, Len(vMod.goText) - tagHeadLength)
         ResultTextBox.Text = vMod.goText
     End Sub
 

@@ -45,7 +45,6 @@ Public Class MainForm
 
     Private Sub MainForm_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         vMod.goText = SourceTextBox.Text
-        SourceTextBox.SelectAll()
         ' Leaves the caret at the start with nothing selected.
         SourceTextBox.Select(0, 0)
         Me.TopMost = True
